@@ -1,0 +1,137 @@
+Imports System.IO
+Imports Xunit
+
+' Runs LanvoTix.exe under Mono on the X display of the test run, each test with a fresh TMPDIR (Mono's Temp).
+Public Class LauncherTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Config As String = New DirectoryInfo(AppContext.BaseDirectory).Parent.Name
+    Private Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", ".."))
+    Private Shared ReadOnly LauncherExe As String = Path.Combine(Root, "002_LanvoTix", "src", "bin", Config, "net48", "LanvoTix.exe")
+    Private Shared ReadOnly InfosysExe As String = Path.Combine(Root, "001_WindowsApplication1", "src", "bin", Config, "net48", "Infosys.exe")
+
+    Private ReadOnly Temp As String = Directory.CreateTempSubdirectory("lanvotix").FullName
+    Private ReadOnly Started As New List(Of Process)
+
+    Private ReadOnly Property CopiedExe As String
+        Get
+            Return Path.Combine(Temp, "DrariLor", "Infosys", "Infosys.exe")
+        End Get
+    End Property
+
+    Private Function StartLauncher(Optional Exe As String = Nothing) As Process
+        Dim Info As New ProcessStartInfo("mono", """" & If(Exe, LauncherExe) & """")
+        Info.Environment("TMPDIR") = Temp
+        Info.Environment("MONO_IOMAP") = "all"
+        Info.UseShellExecute = False
+        Dim Launcher = Process.Start(Info)
+        Started.Add(Launcher)
+        Return Launcher
+    End Function
+
+    Private Sub WaitForExit(Launcher As Process)
+        Assert.True(Launcher.WaitForExit(60000), "LanvoTix did not end")
+    End Sub
+
+    ' Mono starts a managed exe as mono-sgen, so the copy is found by the path on its command line.
+    Private Function CopyRunning() As Boolean
+        For Each Dir As String In Directory.GetDirectories("/proc")
+            Try
+                Dim CommandLine = File.ReadAllText(Path.Combine(Dir, "cmdline")).Replace("\", "/")
+                If CommandLine.Contains(CopiedExe) Then
+                    Started.Add(Process.GetProcessById(Integer.Parse(Path.GetFileName(Dir))))
+                    Return True
+                End If
+            Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is ArgumentException
+            End Try
+        Next
+        Return False
+    End Function
+
+    Private Shared Function Xdotool(Args As String) As String
+        Dim Info As New ProcessStartInfo("xdotool", Args)
+        Info.RedirectStandardOutput = True
+        Using Tool = Process.Start(Info)
+            Dim Output = Tool.StandardOutput.ReadToEnd()
+            Tool.WaitForExit()
+            Return Output.Trim()
+        End Using
+    End Function
+
+    ' Waits for the window with this title, gives it the keyboard and types into it.
+    Private Shared Sub Answer(Title As String, Keys As String)
+        Dim Window As String = ""
+        For Tries = 1 To 60
+            Window = Xdotool("search --name """ & Title & """").Split(ControlChars.Lf)(0)
+            If Window <> "" Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.NotEqual("", Window)
+        Threading.Thread.Sleep(500)
+        Xdotool("windowfocus --sync " & Window)
+        Xdotool(Keys)
+    End Sub
+
+    Private Sub AssertCopiedAndStarted()
+        Assert.Equal(File.ReadAllBytes(InfosysExe), File.ReadAllBytes(CopiedExe))
+        Assert.True(CopyRunning(), "the copy of Infosys.exe is not running")
+    End Sub
+
+    <Fact>
+    Public Sub CopiesAndStartsTheExeNamedInTempIni()
+        File.WriteAllText(Path.Combine(Temp, "Infosys.ini"), InfosysExe)
+        WaitForExit(StartLauncher())
+        AssertCopiedAndStarted()
+    End Sub
+
+    <Fact>
+    Public Sub TakesTheIniBesideTheLauncher()
+        Dim Folder = Directory.CreateTempSubdirectory("lanvotix-app").FullName
+        File.Copy(LauncherExe, Path.Combine(Folder, "LanvoTix.exe"))
+        File.WriteAllText(Path.Combine(Folder, "Infosys.ini"), InfosysExe)
+        WaitForExit(StartLauncher(Path.Combine(Folder, "LanvoTix.exe")))
+        Assert.Equal(InfosysExe, File.ReadAllText(Path.Combine(Temp, "Infosys.ini")))
+        AssertCopiedAndStarted()
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub AsksForTheExeOnFirstRun()
+        Dim Launcher = StartLauncher()
+        Answer("Locate Infosys Executable", "type """ & InfosysExe & """")
+        Xdotool("key Return")
+        WaitForExit(Launcher)
+        Assert.Equal(InfosysExe, File.ReadAllText(Path.Combine(Temp, "Infosys.ini")))
+        AssertCopiedAndStarted()
+    End Sub
+
+    <Fact>
+    Public Sub ReportsAMissingExeAndForgetsIt()
+        File.WriteAllText(Path.Combine(Temp, "Infosys.ini"), Path.Combine(Temp, "gone", "Infosys.exe"))
+        Dim Launcher = StartLauncher()
+        Answer("Missing Executable File", "key Return")
+        WaitForExit(Launcher)
+        Assert.False(File.Exists(Path.Combine(Temp, "Infosys.ini")))
+        Assert.False(Directory.Exists(Path.Combine(Temp, "DrariLor")))
+        Assert.False(CopyRunning())
+    End Sub
+
+    <Fact>
+    Public Sub EndsARunningInfosysFirst()
+        Dim Native = Path.Combine(Temp, "Infosys")
+        File.Copy("/bin/sleep", Native)
+        Dim Running = Process.Start(Native, "600")
+        Started.Add(Running)
+        File.WriteAllText(Path.Combine(Temp, "Infosys.ini"), InfosysExe)
+        WaitForExit(StartLauncher())
+        Assert.True(Running.HasExited, "the running Infosys was not ended")
+        AssertCopiedAndStarted()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each Running In Started
+            If Not Running.HasExited Then Running.Kill()
+        Next
+        Directory.Delete(Temp, True)
+    End Sub
+End Class
