@@ -81,7 +81,7 @@ Public Class Form1
 
             SmtpServer.Credentials = New System.Net.NetworkCredential("updater@sender.example", "YOUR_SMTP_PASSWORD")
             SmtpServer.Port = 587
-            SmtpServer.Host = "smtp-relay.sendinblue.com"
+            SmtpServer.Host = My.Settings.SmtpHost
 
             mail = New System.Net.Mail.MailMessage()
             mail.From = New System.Net.Mail.MailAddress("updater@sender.example")

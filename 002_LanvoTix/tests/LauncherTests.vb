@@ -9,6 +9,7 @@ Public Class LauncherTests
     Private Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", ".."))
     Private Shared ReadOnly LauncherExe As String = Path.Combine(Root, "002_LanvoTix", "src", "bin", Config, "net48", "LanvoTix.exe")
     Private Shared ReadOnly InfosysExe As String = Path.Combine(Root, "001_WindowsApplication1", "src", "bin", Config, "net48", "Infosys.exe")
+    Private Shared ReadOnly Relay As String = Path.Combine(Root, "stubs", "SmtpRelay")
 
     Private ReadOnly Temp As String = Directory.CreateTempSubdirectory("lanvotix").FullName
     Private ReadOnly Started As New List(Of Process)
@@ -126,6 +127,36 @@ Public Class LauncherTests
         WaitForExit(StartLauncher())
         Assert.True(Running.HasExited, "the running Infosys was not ended")
         AssertCopiedAndStarted()
+    End Sub
+
+    <Fact>
+    Public Sub MailsAnErrorReportWhenTheCopyFails()
+        Dim Mail = Path.Combine(Temp, "mail")
+        Dim Info As New ProcessStartInfo("dotnet", """" & Path.Combine(Relay, "bin", Config, "net10.0", "SmtpRelay.dll") & """ """ & Mail & """")
+        Info.Environment("OPENSSL_CONF") = Path.Combine(Relay, "openssl.cnf")
+        Info.RedirectStandardOutput = True
+        Dim Server = Process.Start(Info)
+        Started.Add(Server)
+        Server.StandardOutput.ReadLine()
+
+        Dim App = Directory.CreateDirectory(Path.Combine(Temp, "app")).FullName
+        File.Copy(LauncherExe, Path.Combine(App, "LanvoTix.exe"))
+        File.WriteAllText(Path.Combine(App, "LanvoTix.exe.config"), File.ReadAllText(LauncherExe & ".config").Replace("smtp-relay.sendinblue.com", "localhost"))
+        Dim Installed = Directory.CreateDirectory(Path.Combine(Temp, "installed")).FullName
+        File.Copy(InfosysExe, Path.Combine(Installed, "Infosys.exe"))
+        Directory.CreateDirectory(Path.Combine(Installed, "Infosys", "Settings"))
+        File.WriteAllText(Path.Combine(Installed, "Infosys", "Settings", "ErrorReport.dat"), "reports@test.example" & vbLf)
+        File.WriteAllText(Path.Combine(Temp, "Infosys.ini"), Path.Combine(Installed, "Infosys.exe"))
+        Directory.CreateDirectory(CopiedExe)
+
+        WaitForExit(StartLauncher(Path.Combine(App, "LanvoTix.exe")))
+        Dim Report = File.ReadAllText(Assert.Single(Directory.GetFiles(Mail, "*.eml")))
+        Assert.Contains("From: updater@sender.example" & vbCrLf, Report)
+        Assert.Contains("To: reports@test.example" & vbCrLf, Report)
+        Assert.Contains("Subject: Infosys Updater Error Report" & vbCrLf, Report)
+        Assert.Contains("Computer Name: " & Environment.MachineName & vbCrLf, Report)
+        Assert.Contains("Stack Trace:" & vbCrLf & "System.IO.IOException", Report)
+        Assert.Contains("at LanvoTix.Form1.Form1_Load", Report)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
