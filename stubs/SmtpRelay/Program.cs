@@ -30,7 +30,7 @@ if (!File.Exists(kept))
     File.WriteAllBytes(kept, made.Export(X509ContentType.Pfx));
 }
 var certificate = X509CertificateLoader.LoadPkcs12FromFile(kept, null);
-var pem = Path.Combine(folder, "cert.pem");
+var pem = Path.ChangeExtension(kept, ".pem");
 File.WriteAllText(pem, certificate.ExportCertificatePem());
 using (var sync = Process.Start("cert-sync", $"--quiet --user \"{pem}\"")) sync.WaitForExit();
 
