@@ -26,7 +26,7 @@ Public Class Form1
         End If
 
         If System.IO.File.Exists(InfosysExeFile) = False Then
-            MsgBox("Infosys Launcher is unable to locate the executable file." & vbCrLf & vbCrLf & "Filename = " & InfosysExeFile & vbCrLf & vbCrLf & "Please notify your network administrator and try again.", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.SystemModal, "Missing Executable File")
+            MsgBox("Infosys Launcher is unable to locate the executable file." & vbCrLf & vbCrLf & "Filename = " & InfosysExeFile & vbCrLf & vbCrLf & "Please notify your network administrator and try again.", MsgBoxStyle.Critical Or MsgBoxStyle.SystemModal, "Missing Executable File")
             If System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp & "\Infosys.ini") Then
                 My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & "\Infosys.ini")
             End If
@@ -88,7 +88,7 @@ Public Class Form1
             Dim ReportTo As String = "admin@reports.example"
             If System.IO.File.Exists(Infosyspath & "Infosys\Settings\ErrorReport.dat") Then
                 Dim TempMail As String = My.Computer.FileSystem.ReadAllText(Infosyspath & "Infosys\Settings\ErrorReport.dat")
-                ReportTo = Mid(TempMail, 1, Len(TempMail) - 1)
+                If Len(TempMail) > 1 Then ReportTo = Mid(TempMail, 1, Len(TempMail) - 1)
             End If
             mail.To.Add(ReportTo)
             mail.Subject = "Infosys Updater Error Report"
@@ -98,7 +98,11 @@ Public Class Form1
             If System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp & "\DrariLor\Infosys\Infosys.exe") Then
                 System.Diagnostics.Process.Start(My.Computer.FileSystem.SpecialDirectories.Temp & "\DrariLor\Infosys\Infosys.exe")
             Else
-                SmtpServer.Send(mail)
+                Try
+                    SmtpServer.Send(mail)
+                Catch SendError As Exception
+
+                End Try
             End If
             End
         End Try

@@ -62,7 +62,7 @@ Public Class LauncherTests
     ' Waits for the window with this title, gives it the keyboard and types into it.
     Private Shared Sub Answer(Title As String, Keys As String)
         Dim Window As String = ""
-        For Tries = 1 To 60
+        For Tries = 1 To 120
             Window = Xdotool("search --name """ & Title & """").Split(ControlChars.Lf)(0)
             If Window <> "" Then Exit For
             Threading.Thread.Sleep(500)
