@@ -87,13 +87,12 @@ Public Class LauncherTests
 
     <Fact>
     Public Sub TakesTheIniBesideTheLauncher()
-        Dim Folder = Directory.CreateTempSubdirectory("lanvotix-app").FullName
-        File.Copy(LauncherExe, Path.Combine(Folder, "LanvoTix.exe"))
-        File.WriteAllText(Path.Combine(Folder, "Infosys.ini"), InfosysExe)
-        WaitForExit(StartLauncher(Path.Combine(Folder, "LanvoTix.exe")))
+        Dim App = Directory.CreateDirectory(Path.Combine(Temp, "app")).FullName
+        File.Copy(LauncherExe, Path.Combine(App, "LanvoTix.exe"))
+        File.WriteAllText(Path.Combine(App, "Infosys.ini"), InfosysExe)
+        WaitForExit(StartLauncher(Path.Combine(App, "LanvoTix.exe")))
         Assert.Equal(InfosysExe, File.ReadAllText(Path.Combine(Temp, "Infosys.ini")))
         AssertCopiedAndStarted()
-        Directory.Delete(Folder, True)
     End Sub
 
     <Fact>
