@@ -7,7 +7,7 @@ Public Class Form1
         If System.IO.File.Exists(SourcePath & "\Infosys.ini") Then
             My.Computer.FileSystem.CopyFile(SourcePath & "\Infosys.ini", My.Computer.FileSystem.SpecialDirectories.Temp & "\Infosys.ini", True)
         End If
-        Dim SourceFile As String = My.Computer.FileSystem.SpecialDirectories.Temp
+        Dim TempFolder As String = My.Computer.FileSystem.SpecialDirectories.Temp
         If System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp & "\Infosys.ini") Then
             InfosysExeFile = My.Computer.FileSystem.ReadAllText(My.Computer.FileSystem.SpecialDirectories.Temp & "\Infosys.ini")
         Else
@@ -35,7 +35,7 @@ Public Class Form1
 
         Try
             Dim SW1 As System.IO.StreamWriter
-            SW1 = New System.IO.StreamWriter(SourceFile & "\Infosys.ini")
+            SW1 = New System.IO.StreamWriter(TempFolder & "\Infosys.ini")
             SW1.Write(InfosysExeFile)
             SW1.Close()
         Catch ex As Exception
