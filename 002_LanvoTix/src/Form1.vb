@@ -43,19 +43,19 @@ Public Class Form1
         End Try
         Infosyspath = System.IO.Path.GetDirectoryName(InfosysExeFile) & "\"
 
-        Dim ExeName = System.Diagnostics.Process.GetProcessesByName("BRAVERIX Infosys")
-        For i As Integer = 0 To ExeName.Count - 1
+        Dim InfosysProcesses = System.Diagnostics.Process.GetProcessesByName("BRAVERIX Infosys")
+        For i As Integer = 0 To InfosysProcesses.Count - 1
             Try
-                ExeName(i).Kill()
+                InfosysProcesses(i).Kill()
             Catch ex As Exception
 
             End Try
         Next
 
-        ExeName = System.Diagnostics.Process.GetProcessesByName("Infosys")
-        For i As Integer = 0 To ExeName.Count - 1
+        InfosysProcesses = System.Diagnostics.Process.GetProcessesByName("Infosys")
+        For i As Integer = 0 To InfosysProcesses.Count - 1
             Try
-                ExeName(i).Kill()
+                InfosysProcesses(i).Kill()
             Catch ex As Exception
 
             End Try
