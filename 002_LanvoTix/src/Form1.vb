@@ -83,7 +83,6 @@ Public Class Form1
             SmtpServer.Port = 587
             SmtpServer.Host = My.Settings.SmtpHost
 
-            mail = New System.Net.Mail.MailMessage()
             mail.From = New System.Net.Mail.MailAddress("updater@sender.example")
             Dim ReportTo As String = "admin@reports.example"
             If System.IO.File.Exists(Infosyspath & "Infosys\Settings\ErrorReport.dat") Then
