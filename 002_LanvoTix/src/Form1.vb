@@ -91,7 +91,7 @@ Public Class Form1
             End If
             mail.To.Add(ReportTo)
             mail.Subject = "Infosys Updater Error Report"
-            mail.Body = "Infosys Updater has encountered an error.  Details are as follows:" & vbCrLf & vbCrLf & "Computer Name: " & My.Computer.Name.ToString & vbCrLf & "Current User: " & Environment.UserName & vbCrLf & "Host Name: " & System.Net.Dns.GetHostName & vbCrLf & "IP Address: " & System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList(0).ToString & vbCrLf & "Date/Time: " & Format(Now, "MMM dd, yyyy HH:mm") & vbCrLf & "Stack Trace:" & vbCrLf & ex.ToString
+            mail.Body = "Infosys Updater has encountered an error.  Details are as follows:" & vbCrLf & vbCrLf & "Computer Name: " & My.Computer.Name & vbCrLf & "Current User: " & Environment.UserName & vbCrLf & "Host Name: " & System.Net.Dns.GetHostName & vbCrLf & "IP Address: " & System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList(0).ToString & vbCrLf & "Date/Time: " & Format(Now, "MMM dd, yyyy HH:mm") & vbCrLf & "Stack Trace:" & vbCrLf & ex.ToString
 
             SmtpServer.EnableSsl = True
             If System.IO.File.Exists(My.Computer.FileSystem.SpecialDirectories.Temp & "\DrariLor\Infosys\Infosys.exe") Then
